@@ -27,6 +27,8 @@ Partial Public Class frmPing
                 ' One silent host can therefore hold back the rest of the list by about five
                 ' seconds. The entry's ToString is the host name or address that is pinged.
                 Dim reply As PingReply = pingSender.Send(i.ToString)
+                ' The rest of this host's pass writes the boxes, so it runs on the form's thread.
+                Invoke(Sub()
                 ' Any status other than Success, including TimedOut, goes to the fail branch for
                 ' the same row.
                 If reply.Status = IPStatus.Success Then
@@ -347,6 +349,7 @@ Partial Public Class frmPing
                 End If
                 ' Repaints once more for the row just written, before the next host is pinged.
                 Refresh()
+                       End Sub)
             Next
             y = 0
         Loop
