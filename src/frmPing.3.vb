@@ -356,4 +356,30 @@ Partial Public Class frmPing
 
     End Function
 
+    ''' <summary>
+    ''' Mails a fresh screen shot to My.Settings.stremail, through the smtp settings of the program's
+    ''' .config file (system.net/mailSettings/smtp).
+    ''' </summary>
+    Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
+        Getss()
+        Using mail As New MailMessage(), client As New SmtpClient()
+            mail.To.Add(My.Settings.stremail)
+            mail.Subject = Text
+            mail.Body = Text
+            mail.Attachments.Add(New Attachment(IO.Path.Combine(Application.StartupPath, "ScreenShot.png"), New ContentType("image/png")))
+            Try
+                client.Send(mail)
+            Catch ex As SmtpException
+                MsgBox(ex.Message)
+            End Try
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' The scheduled alert: sends the Email button's mail when My.Settings.strstatus is "Enabled".
+    ''' </summary>
+    Private Sub Evttmr_Tick(sender As Object, e As EventArgs) Handles Evttmr.Tick, Button6.Click
+        If My.Settings.strstatus = "Enabled" Then Button4_Click(sender, e)
+    End Sub
+
 End Class

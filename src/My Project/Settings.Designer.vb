@@ -24,6 +24,17 @@ Namespace My
                 Me("strstatus") = value
             End Set
         End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("root@localhost")> _
+        Public Property stremail() As String
+            Get
+                Return CType(Me("stremail"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("stremail") = value
+            End Set
+        End Property
     End Class
 End Namespace
 
