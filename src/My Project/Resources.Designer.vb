@@ -11,8 +11,6 @@ Namespace My.Resources
 
         Private resourceMan As Global.System.Resources.ResourceManager
 
-        Private resourceCulture As Global.System.Globalization.CultureInfo
-
         '''<summary>
         '''  Returns the cached ResourceManager instance used by this class.
         '''</summary>
@@ -25,46 +23,33 @@ Namespace My.Resources
             End Get
         End Property
 
-        '''<summary>
-        '''  Overrides the current thread's CurrentUICulture property for all
-        '''  resource lookups using this strongly typed resource class.
-        '''</summary>
-        Friend Property Culture() As Global.System.Globalization.CultureInfo
-            Get
-                Return resourceCulture
-            End Get
-            Set(ByVal value As Global.System.Globalization.CultureInfo)
-                resourceCulture = value
-            End Set
-        End Property
-
         Friend ReadOnly Property About__2() As System.Drawing.Bitmap
             Get
-                Return CType(ResourceManager.GetObject("About__2", resourceCulture), System.Drawing.Bitmap)
+                Return CType(ResourceManager.GetObject("About__2"), System.Drawing.Bitmap)
             End Get
         End Property
 
         Friend ReadOnly Property camera2() As System.Drawing.Bitmap
             Get
-                Return CType(ResourceManager.GetObject("camera2", resourceCulture), System.Drawing.Bitmap)
+                Return CType(ResourceManager.GetObject("camera2"), System.Drawing.Bitmap)
             End Get
         End Property
 
         Friend ReadOnly Property Email__2_() As System.Drawing.Bitmap
             Get
-                Return CType(ResourceManager.GetObject("Email__2_", resourceCulture), System.Drawing.Bitmap)
+                Return CType(ResourceManager.GetObject("Email__2_"), System.Drawing.Bitmap)
             End Get
         End Property
 
         Friend ReadOnly Property flag_canada() As System.Drawing.Bitmap
             Get
-                Return CType(ResourceManager.GetObject("flag_canada", resourceCulture), System.Drawing.Bitmap)
+                Return CType(ResourceManager.GetObject("flag_canada"), System.Drawing.Bitmap)
             End Get
         End Property
 
         Friend ReadOnly Property Icon08__41_() As System.Drawing.Bitmap
             Get
-                Return CType(ResourceManager.GetObject("Icon08__41_", resourceCulture), System.Drawing.Bitmap)
+                Return CType(ResourceManager.GetObject("Icon08__41_"), System.Drawing.Bitmap)
             End Get
         End Property
     End Module
