@@ -61,12 +61,12 @@ Public Class MailTests
     <InlineData("Disabled", 0)>
     Public Sub TheAlertMailsOnlyWhenEnabled(status As String, mails As Integer)
         Dim form = Open("Loop@127.0.0.1")
-        Global.WindowsApplication1.My.MySettings.Default.strstatus = status
+        Global.WindowsApplication1.My.MySettings.Default("strstatus") = status
         Try
             form.Button6.PerformClick()
             Assert.Equal(mails, received.Count)
         Finally
-            Global.WindowsApplication1.My.MySettings.Default.strstatus = "Disabled"
+            Global.WindowsApplication1.My.MySettings.Default("strstatus") = "Disabled"
             form.Close()
         End Try
     End Sub

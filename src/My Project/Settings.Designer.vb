@@ -14,26 +14,20 @@ Namespace My
             End Get
         End Property
 
-        <Global.System.Configuration.UserScopedSettingAttribute(), _
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
          Global.System.Configuration.DefaultSettingValueAttribute("Disabled")> _
-        Public Property strstatus() As String
+        Public ReadOnly Property strstatus() As String
             Get
                 Return CType(Me("strstatus"), String)
             End Get
-            Set(ByVal value As String)
-                Me("strstatus") = value
-            End Set
         End Property
 
-        <Global.System.Configuration.UserScopedSettingAttribute(), _
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
          Global.System.Configuration.DefaultSettingValueAttribute("root@localhost")> _
-        Public Property stremail() As String
+        Public ReadOnly Property stremail() As String
             Get
                 Return CType(Me("stremail"), String)
             End Get
-            Set(ByVal value As String)
-                Me("stremail") = value
-            End Set
         End Property
     End Class
 End Namespace
