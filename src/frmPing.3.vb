@@ -25,13 +25,21 @@ Partial Public Class frmPing
                 Dim pingSender As New Ping()
                 ' Send blocks until a reply arrives or the default timeout of 5000 ms runs out.
                 ' One silent host can therefore hold back the rest of the list by about five
-                ' seconds. The entry's ToString is the host name or address that is pinged.
-                Dim reply As PingReply = pingSender.Send(i.ToString)
+                ' seconds. The entry's ToString is the host name or address that is pinged. A name
+                ' that doesn't resolve, or a network error, leaves reply Nothing: a failed ping.
+                Dim reply As PingReply = Nothing
+                Try
+                    reply = pingSender.Send(i.ToString)
+                Catch ex As PingException
+                Catch ex As Net.Sockets.SocketException
+                Finally
+                    pingSender.Dispose()
+                End Try
                 ' The rest of this host's pass writes the boxes, so it runs on the form's thread.
                 Invoke(Sub()
-                ' Any status other than Success, including TimedOut, goes to the fail branch for
-                ' the same row.
-                If reply.Status = IPStatus.Success Then
+                ' No reply, or any status other than Success, including TimedOut, goes to the fail
+                ' branch for the same row.
+                If reply IsNot Nothing AndAlso reply.Status = IPStatus.Success Then
                     ' Refresh repaints the form at once, so values written for earlier rows appear
                     ' while this loop is still running.
                     Refresh()
@@ -47,7 +55,8 @@ Partial Public Class frmPing
                         ' This is the length of the data echoed back in the reply, not the size of
                         ' the whole packet.
                         Me.TextBox133.Text = reply.Buffer.Length.ToString
-                        Me.TextBox210.Text = reply.Options.Ttl.ToString
+                        ' An IPv6 reply carries no options, so its TTL box stays empty.
+                        Me.TextBox210.Text = reply.Options?.Ttl.ToString
                         ' Only an empty box is reset to 0 here. Any other non-numeric text in it
                         ' goes straight to CInt below.
                         If Me.TextBox193.Text = "" Then Me.TextBox193.Text = 0
@@ -64,7 +73,7 @@ Partial Public Class frmPing
                         pass(Me.TextBox2, Me.TextBox32, Me.TextBox62, Me.TextBox149, Me.TextBox134, Me.TextBox209, Me.TextBox194)
                         Me.TextBox149.Text = reply.RoundtripTime
                         Me.TextBox134.Text = reply.Buffer.Length.ToString
-                        Me.TextBox209.Text = reply.Options.Ttl.ToString
+                        Me.TextBox209.Text = reply.Options?.Ttl.ToString
                         ' Row 2 tests IsNumeric instead of emptiness, so any non-numeric text is
                         ' reset to 0, not only an empty box. Rows 13 and 14 do the same.
                         If Not IsNumeric(Me.TextBox194.Text) Then Me.TextBox194.Text = 0
@@ -75,7 +84,7 @@ Partial Public Class frmPing
                         pass(Me.TextBox3, Me.TextBox33, Me.TextBox63, Me.TextBox148, Me.TextBox111, Me.TextBox208, Me.TextBox171)
                         Me.TextBox148.Text = reply.RoundtripTime
                         Me.TextBox111.Text = reply.Buffer.Length.ToString
-                        Me.TextBox208.Text = reply.Options.Ttl.ToString
+                        Me.TextBox208.Text = reply.Options?.Ttl.ToString
                         If Me.TextBox171.Text = "" Then Me.TextBox171.Text = 0
                         Me.TextBox171.Text = (CInt(Me.TextBox171.Text) * (CInt(Me.TextBox3.Text) - 1) + CInt(Me.TextBox148.Text)) / CInt(Me.TextBox3.Text)
                     End If
@@ -84,7 +93,7 @@ Partial Public Class frmPing
                         pass(Me.TextBox4, Me.TextBox34, Me.TextBox64, Me.TextBox147, Me.TextBox112, Me.TextBox207, Me.TextBox172)
                         Me.TextBox147.Text = reply.RoundtripTime
                         Me.TextBox112.Text = reply.Buffer.Length.ToString
-                        Me.TextBox207.Text = reply.Options.Ttl.ToString
+                        Me.TextBox207.Text = reply.Options?.Ttl.ToString
                         If Me.TextBox172.Text = "" Then Me.TextBox172.Text = 0
                         Me.TextBox172.Text = (CInt(Me.TextBox172.Text) * (CInt(Me.TextBox4.Text) - 1) + CInt(Me.TextBox147.Text)) / CInt(Me.TextBox4.Text)
                     End If
@@ -93,7 +102,7 @@ Partial Public Class frmPing
                         pass(Me.TextBox5, Me.TextBox35, Me.TextBox65, Me.TextBox143, Me.TextBox113, Me.TextBox203, Me.TextBox173)
                         Me.TextBox143.Text = reply.RoundtripTime
                         Me.TextBox113.Text = reply.Buffer.Length.ToString
-                        Me.TextBox203.Text = reply.Options.Ttl.ToString
+                        Me.TextBox203.Text = reply.Options?.Ttl.ToString
                         If Me.TextBox173.Text = "" Then Me.TextBox173.Text = 0
                         Me.TextBox173.Text = (CInt(Me.TextBox173.Text) * (CInt(Me.TextBox5.Text) - 1) + CInt(Me.TextBox143.Text)) / CInt(Me.TextBox5.Text)
                     End If
@@ -101,7 +110,7 @@ Partial Public Class frmPing
                         pass(Me.TextBox6, Me.TextBox36, Me.TextBox66, Me.TextBox144, Me.TextBox114, Me.TextBox204, Me.TextBox174)
                         Me.TextBox144.Text = reply.RoundtripTime
                         Me.TextBox114.Text = reply.Buffer.Length.ToString
-                        Me.TextBox204.Text = reply.Options.Ttl.ToString
+                        Me.TextBox204.Text = reply.Options?.Ttl.ToString
                         If Me.TextBox174.Text = "" Then Me.TextBox174.Text = 0
                         Me.TextBox174.Text = (CInt(Me.TextBox174.Text) * (CInt(Me.TextBox6.Text) - 1) + CInt(Me.TextBox144.Text)) / CInt(Me.TextBox6.Text)
                     End If
@@ -109,7 +118,7 @@ Partial Public Class frmPing
                         pass(Me.TextBox7, Me.TextBox37, Me.TextBox67, Me.TextBox145, Me.TextBox115, Me.TextBox205, Me.TextBox175)
                         Me.TextBox145.Text = reply.RoundtripTime
                         Me.TextBox115.Text = reply.Buffer.Length.ToString
-                        Me.TextBox205.Text = reply.Options.Ttl.ToString
+                        Me.TextBox205.Text = reply.Options?.Ttl.ToString
                         If Me.TextBox175.Text = "" Then Me.TextBox175.Text = 0
                         Me.TextBox175.Text = (CInt(Me.TextBox175.Text) * (CInt(Me.TextBox7.Text) - 1) + CInt(Me.TextBox145.Text)) / CInt(Me.TextBox7.Text)
                     End If
@@ -117,7 +126,7 @@ Partial Public Class frmPing
                         pass(Me.TextBox8, Me.TextBox38, Me.TextBox68, Me.TextBox146, Me.TextBox116, Me.TextBox206, Me.TextBox176)
                         Me.TextBox146.Text = reply.RoundtripTime
                         Me.TextBox116.Text = reply.Buffer.Length.ToString
-                        Me.TextBox206.Text = reply.Options.Ttl.ToString
+                        Me.TextBox206.Text = reply.Options?.Ttl.ToString
                         If Me.TextBox176.Text = "" Then Me.TextBox176.Text = 0
                         Me.TextBox176.Text = (CInt(Me.TextBox176.Text) * (CInt(Me.TextBox8.Text) - 1) + CInt(Me.TextBox146.Text)) / CInt(Me.TextBox8.Text)
                     End If
@@ -125,7 +134,7 @@ Partial Public Class frmPing
                         pass(Me.TextBox9, Me.TextBox39, Me.TextBox69, Me.TextBox139, Me.TextBox117, Me.TextBox199, Me.TextBox177)
                         Me.TextBox139.Text = reply.RoundtripTime
                         Me.TextBox117.Text = reply.Buffer.Length.ToString
-                        Me.TextBox199.Text = reply.Options.Ttl.ToString
+                        Me.TextBox199.Text = reply.Options?.Ttl.ToString
                         If Me.TextBox177.Text = "" Then Me.TextBox177.Text = 0
                         Me.TextBox177.Text = (CInt(Me.TextBox177.Text) * (CInt(Me.TextBox9.Text) - 1) + CInt(Me.TextBox139.Text)) / CInt(Me.TextBox9.Text)
                     End If
@@ -133,7 +142,7 @@ Partial Public Class frmPing
                         pass(Me.TextBox10, Me.TextBox40, Me.TextBox70, Me.TextBox140, Me.TextBox118, Me.TextBox200, Me.TextBox178)
                         Me.TextBox140.Text = reply.RoundtripTime
                         Me.TextBox118.Text = reply.Buffer.Length.ToString
-                        Me.TextBox200.Text = reply.Options.Ttl.ToString
+                        Me.TextBox200.Text = reply.Options?.Ttl.ToString
                         If Me.TextBox178.Text = "" Then Me.TextBox178.Text = 0
                         Me.TextBox178.Text = (CInt(Me.TextBox178.Text) * (CInt(Me.TextBox10.Text) - 1) + CInt(Me.TextBox140.Text)) / CInt(Me.TextBox10.Text)
                     End If
@@ -141,7 +150,7 @@ Partial Public Class frmPing
                         pass(Me.TextBox11, Me.TextBox41, Me.TextBox71, Me.TextBox141, Me.TextBox91, Me.TextBox201, Me.TextBox151)
                         Me.TextBox141.Text = reply.RoundtripTime
                         Me.TextBox91.Text = reply.Buffer.Length.ToString
-                        Me.TextBox201.Text = reply.Options.Ttl.ToString
+                        Me.TextBox201.Text = reply.Options?.Ttl.ToString
                         If Me.TextBox151.Text = "" Then Me.TextBox151.Text = 0
                         Me.TextBox151.Text = (CInt(Me.TextBox151.Text) * (CInt(Me.TextBox11.Text) - 1) + CInt(Me.TextBox141.Text)) / CInt(Me.TextBox11.Text)
                     End If
@@ -149,7 +158,7 @@ Partial Public Class frmPing
                         pass(Me.TextBox12, Me.TextBox42, Me.TextBox72, Me.TextBox142, Me.TextBox92, Me.TextBox202, Me.TextBox152)
                         Me.TextBox142.Text = reply.RoundtripTime
                         Me.TextBox92.Text = reply.Buffer.Length.ToString
-                        Me.TextBox202.Text = reply.Options.Ttl.ToString
+                        Me.TextBox202.Text = reply.Options?.Ttl.ToString
                         If Me.TextBox152.Text = "" Then Me.TextBox152.Text = 0
                         Me.TextBox152.Text = (CInt(Me.TextBox152.Text) * (CInt(Me.TextBox12.Text) - 1) + CInt(Me.TextBox142.Text)) / CInt(Me.TextBox12.Text)
                     End If
@@ -160,7 +169,7 @@ Partial Public Class frmPing
                         pass(Me.TextBox14, Me.TextBox43, Me.TextBox73, Me.TextBox136, Me.TextBox93, Me.TextBox196, Me.TextBox153)
                         Me.TextBox136.Text = reply.RoundtripTime
                         Me.TextBox93.Text = reply.Buffer.Length.ToString
-                        Me.TextBox196.Text = reply.Options.Ttl.ToString
+                        Me.TextBox196.Text = reply.Options?.Ttl.ToString
                         If Not IsNumeric(Me.TextBox153.Text) Then Me.TextBox153.Text = 0
                         Me.TextBox153.Text = ((CInt(Me.TextBox153.Text) * (CInt(Me.TextBox14.Text) - 1) + CInt(Me.TextBox136.Text)) / CInt(Me.TextBox14.Text)).ToString
                     End If
@@ -169,7 +178,7 @@ Partial Public Class frmPing
                         pass(Me.TextBox13, Me.TextBox44, Me.TextBox74, Me.TextBox135, Me.TextBox94, Me.TextBox195, Me.TextBox154)
                         Me.TextBox135.Text = reply.RoundtripTime
                         Me.TextBox94.Text = reply.Buffer.Length.ToString
-                        Me.TextBox195.Text = reply.Options.Ttl.ToString
+                        Me.TextBox195.Text = reply.Options?.Ttl.ToString
                         If Not IsNumeric(Me.TextBox154.Text) Then Me.TextBox154.Text = 0
                         Me.TextBox154.Text = (CInt(Me.TextBox154.Text) * (CInt(Me.TextBox13.Text) - 1) + CInt(Me.TextBox135.Text)) / CInt(Me.TextBox13.Text)
                     End If
@@ -177,7 +186,7 @@ Partial Public Class frmPing
                         pass(Me.TextBox15, Me.TextBox45, Me.TextBox75, Me.TextBox137, Me.TextBox95, Me.TextBox197, Me.TextBox155)
                         Me.TextBox137.Text = reply.RoundtripTime
                         Me.TextBox95.Text = reply.Buffer.Length.ToString
-                        Me.TextBox197.Text = reply.Options.Ttl.ToString
+                        Me.TextBox197.Text = reply.Options?.Ttl.ToString
                         If Me.TextBox155.Text = "" Then Me.TextBox155.Text = 0
                         Me.TextBox155.Text = (CInt(Me.TextBox155.Text) * (CInt(Me.TextBox15.Text) - 1) + CInt(Me.TextBox137.Text)) / CInt(Me.TextBox15.Text)
                     End If
@@ -186,7 +195,7 @@ Partial Public Class frmPing
                         pass(Me.TextBox16, Me.TextBox46, Me.TextBox76, Me.TextBox138, Me.TextBox96, Me.TextBox198, Me.TextBox156)
                         Me.TextBox138.Text = reply.RoundtripTime
                         Me.TextBox96.Text = reply.Buffer.Length.ToString
-                        Me.TextBox198.Text = reply.Options.Ttl.ToString
+                        Me.TextBox198.Text = reply.Options?.Ttl.ToString
                         If Me.TextBox156.Text = "" Then Me.TextBox156.Text = 0
                         Me.TextBox156.Text = (CInt(Me.TextBox156.Text) * (CInt(Me.TextBox16.Text) - 1) + CInt(Me.TextBox138.Text)) / CInt(Me.TextBox16.Text)
                     End If
@@ -194,7 +203,7 @@ Partial Public Class frmPing
                         pass(Me.TextBox17, Me.TextBox47, Me.TextBox77, Me.TextBox119, Me.TextBox97, Me.TextBox179, Me.TextBox157)
                         Me.TextBox119.Text = reply.RoundtripTime
                         Me.TextBox97.Text = reply.Buffer.Length.ToString
-                        Me.TextBox179.Text = reply.Options.Ttl.ToString
+                        Me.TextBox179.Text = reply.Options?.Ttl.ToString
                         If Me.TextBox157.Text = "" Then Me.TextBox157.Text = 0
                         Me.TextBox157.Text = (CInt(Me.TextBox157.Text) * (CInt(Me.TextBox17.Text) - 1) + CInt(Me.TextBox119.Text)) / CInt(Me.TextBox17.Text)
                     End If
@@ -202,7 +211,7 @@ Partial Public Class frmPing
                         pass(Me.TextBox18, Me.TextBox48, Me.TextBox78, Me.TextBox120, Me.TextBox98, Me.TextBox180, Me.TextBox158)
                         Me.TextBox120.Text = reply.RoundtripTime
                         Me.TextBox98.Text = reply.Buffer.Length.ToString
-                        Me.TextBox180.Text = reply.Options.Ttl.ToString
+                        Me.TextBox180.Text = reply.Options?.Ttl.ToString
                         If Me.TextBox158.Text = "" Then Me.TextBox158.Text = 0
                         Me.TextBox158.Text = (CInt(Me.TextBox158.Text) * (CInt(Me.TextBox18.Text) - 1) + CInt(Me.TextBox120.Text)) / CInt(Me.TextBox18.Text)
                     End If
@@ -210,7 +219,7 @@ Partial Public Class frmPing
                         pass(Me.TextBox19, Me.TextBox49, Me.TextBox79, Me.TextBox121, Me.TextBox99, Me.TextBox181, Me.TextBox159)
                         Me.TextBox121.Text = reply.RoundtripTime
                         Me.TextBox99.Text = reply.Buffer.Length.ToString
-                        Me.TextBox181.Text = reply.Options.Ttl.ToString
+                        Me.TextBox181.Text = reply.Options?.Ttl.ToString
                         If Me.TextBox159.Text = "" Then Me.TextBox159.Text = 0
                         Me.TextBox159.Text = (CInt(Me.TextBox159.Text) * (CInt(Me.TextBox19.Text) - 1) + CInt(Me.TextBox121.Text)) / CInt(Me.TextBox19.Text)
                     End If
@@ -218,7 +227,7 @@ Partial Public Class frmPing
                         pass(Me.TextBox20, Me.TextBox50, Me.TextBox80, Me.TextBox122, Me.TextBox100, Me.TextBox182, Me.TextBox160)
                         Me.TextBox122.Text = reply.RoundtripTime
                         Me.TextBox100.Text = reply.Buffer.Length.ToString
-                        Me.TextBox182.Text = reply.Options.Ttl.ToString
+                        Me.TextBox182.Text = reply.Options?.Ttl.ToString
                         If Me.TextBox160.Text = "" Then Me.TextBox160.Text = 0
                         Me.TextBox160.Text = (CInt(Me.TextBox160.Text) * (CInt(Me.TextBox20.Text) - 1) + CInt(Me.TextBox122.Text)) / CInt(Me.TextBox20.Text)
                     End If
@@ -226,7 +235,7 @@ Partial Public Class frmPing
                         pass(Me.TextBox21, Me.TextBox51, Me.TextBox81, Me.TextBox123, Me.TextBox101, Me.TextBox183, Me.TextBox161)
                         Me.TextBox123.Text = reply.RoundtripTime
                         Me.TextBox101.Text = reply.Buffer.Length.ToString
-                        Me.TextBox183.Text = reply.Options.Ttl.ToString
+                        Me.TextBox183.Text = reply.Options?.Ttl.ToString
                         If Me.TextBox161.Text = "" Then Me.TextBox161.Text = 0
                         Me.TextBox161.Text = (CInt(Me.TextBox161.Text) * (CInt(Me.TextBox21.Text) - 1) + CInt(Me.TextBox123.Text)) / CInt(Me.TextBox21.Text)
                     End If
@@ -234,7 +243,7 @@ Partial Public Class frmPing
                         pass(Me.TextBox22, Me.TextBox52, Me.TextBox82, Me.TextBox124, Me.TextBox102, Me.TextBox184, Me.TextBox162)
                         Me.TextBox124.Text = reply.RoundtripTime
                         Me.TextBox102.Text = reply.Buffer.Length.ToString
-                        Me.TextBox184.Text = reply.Options.Ttl.ToString
+                        Me.TextBox184.Text = reply.Options?.Ttl.ToString
                         If Me.TextBox162.Text = "" Then Me.TextBox162.Text = 0
                         Me.TextBox162.Text = (CInt(Me.TextBox162.Text) * (CInt(Me.TextBox22.Text) - 1) + CInt(Me.TextBox124.Text)) / CInt(Me.TextBox22.Text)
                     End If
@@ -242,7 +251,7 @@ Partial Public Class frmPing
                         pass(Me.TextBox23, Me.TextBox53, Me.TextBox83, Me.TextBox125, Me.TextBox103, Me.TextBox185, Me.TextBox163)
                         Me.TextBox125.Text = reply.RoundtripTime
                         Me.TextBox103.Text = reply.Buffer.Length.ToString
-                        Me.TextBox185.Text = reply.Options.Ttl.ToString
+                        Me.TextBox185.Text = reply.Options?.Ttl.ToString
                         If Me.TextBox163.Text = "" Then Me.TextBox163.Text = 0
                         Me.TextBox163.Text = (CInt(Me.TextBox163.Text) * (CInt(Me.TextBox23.Text) - 1) + CInt(Me.TextBox125.Text)) / CInt(Me.TextBox23.Text)
                     End If
@@ -250,7 +259,7 @@ Partial Public Class frmPing
                         pass(Me.TextBox24, Me.TextBox54, Me.TextBox84, Me.TextBox126, Me.TextBox104, Me.TextBox186, Me.TextBox164)
                         Me.TextBox126.Text = reply.RoundtripTime
                         Me.TextBox104.Text = reply.Buffer.Length.ToString
-                        Me.TextBox186.Text = reply.Options.Ttl.ToString
+                        Me.TextBox186.Text = reply.Options?.Ttl.ToString
                         If Me.TextBox164.Text = "" Then Me.TextBox164.Text = 0
                         Me.TextBox164.Text = (CInt(Me.TextBox164.Text) * (CInt(Me.TextBox24.Text) - 1) + CInt(Me.TextBox126.Text)) / CInt(Me.TextBox24.Text)
                     End If
@@ -259,7 +268,7 @@ Partial Public Class frmPing
                         Refresh()
                         Me.TextBox127.Text = reply.RoundtripTime
                         Me.TextBox105.Text = reply.Buffer.Length.ToString
-                        Me.TextBox187.Text = reply.Options.Ttl.ToString
+                        Me.TextBox187.Text = reply.Options?.Ttl.ToString
                         If Me.TextBox165.Text = "" Then Me.TextBox165.Text = 0
                         Me.TextBox165.Text = (CInt(Me.TextBox165.Text) * (CInt(Me.TextBox25.Text) - 1) + CInt(Me.TextBox127.Text)) / CInt(Me.TextBox25.Text)
                     End If
@@ -267,7 +276,7 @@ Partial Public Class frmPing
                         pass(Me.TextBox26, Me.TextBox56, Me.TextBox86, Me.TextBox128, Me.TextBox106, Me.TextBox188, Me.TextBox166)
                         Me.TextBox128.Text = reply.RoundtripTime
                         Me.TextBox106.Text = reply.Buffer.Length.ToString
-                        Me.TextBox188.Text = reply.Options.Ttl.ToString
+                        Me.TextBox188.Text = reply.Options?.Ttl.ToString
                         If Me.TextBox166.Text = "" Then Me.TextBox166.Text = 0
                         Me.TextBox166.Text = (CInt(Me.TextBox166.Text) * (CInt(Me.TextBox26.Text) - 1) + CInt(Me.TextBox128.Text)) / CInt(Me.TextBox26.Text)
                     End If
@@ -275,7 +284,7 @@ Partial Public Class frmPing
                         pass(Me.TextBox27, Me.TextBox57, Me.TextBox87, Me.TextBox129, Me.TextBox107, Me.TextBox189, Me.TextBox167)
                         Me.TextBox129.Text = reply.RoundtripTime
                         Me.TextBox107.Text = reply.Buffer.Length.ToString
-                        Me.TextBox189.Text = reply.Options.Ttl.ToString
+                        Me.TextBox189.Text = reply.Options?.Ttl.ToString
                         If Me.TextBox167.Text = "" Then Me.TextBox167.Text = 0
                         Me.TextBox167.Text = (CInt(Me.TextBox167.Text) * (CInt(Me.TextBox27.Text) - 1) + CInt(Me.TextBox129.Text)) / CInt(Me.TextBox27.Text)
                     End If
@@ -283,7 +292,7 @@ Partial Public Class frmPing
                         pass(Me.TextBox28, Me.TextBox58, Me.TextBox88, Me.TextBox130, Me.TextBox108, Me.TextBox190, Me.TextBox168)
                         Me.TextBox130.Text = reply.RoundtripTime
                         Me.TextBox108.Text = reply.Buffer.Length.ToString
-                        Me.TextBox190.Text = reply.Options.Ttl.ToString
+                        Me.TextBox190.Text = reply.Options?.Ttl.ToString
                         If Me.TextBox168.Text = "" Then Me.TextBox168.Text = 0
                         Me.TextBox168.Text = (CInt(Me.TextBox168.Text) * (CInt(Me.TextBox28.Text) - 1) + CInt(Me.TextBox130.Text)) / CInt(Me.TextBox28.Text)
                     End If
@@ -291,7 +300,7 @@ Partial Public Class frmPing
                         pass(Me.TextBox29, Me.TextBox59, Me.TextBox89, Me.TextBox131, Me.TextBox109, Me.TextBox191, Me.TextBox169)
                         Me.TextBox131.Text = reply.RoundtripTime
                         Me.TextBox109.Text = reply.Buffer.Length.ToString
-                        Me.TextBox191.Text = reply.Options.Ttl.ToString
+                        Me.TextBox191.Text = reply.Options?.Ttl.ToString
                         If Me.TextBox169.Text = "" Then Me.TextBox169.Text = 0
                         Me.TextBox169.Text = (CInt(Me.TextBox169.Text) * (CInt(Me.TextBox29.Text) - 1) + CInt(Me.TextBox131.Text)) / CInt(Me.TextBox29.Text)
                     End If
@@ -299,7 +308,7 @@ Partial Public Class frmPing
                         pass(Me.TextBox30, Me.TextBox60, Me.TextBox90, Me.TextBox132, Me.TextBox110, Me.TextBox192, Me.TextBox170)
                         Me.TextBox132.Text = reply.RoundtripTime
                         Me.TextBox110.Text = reply.Buffer.Length.ToString
-                        Me.TextBox192.Text = reply.Options.Ttl.ToString
+                        Me.TextBox192.Text = reply.Options?.Ttl.ToString
                         If Me.TextBox170.Text = "" Then Me.TextBox170.Text = 0
                         Me.TextBox170.Text = (CInt(Me.TextBox170.Text) * (CInt(Me.TextBox30.Text) - 1) + CInt(Me.TextBox132.Text)) / CInt(Me.TextBox30.Text)
                     End If

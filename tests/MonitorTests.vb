@@ -31,6 +31,17 @@ Public Class MonitorTests
         form.Close()
     End Sub
 
+    <Fact>
+    Public Sub AHostThatDoesNotResolveFailsItsRowAndTheOthersGoOn()
+        Dim form = Open("Bad@no-such-host.invalid", "Loop@127.0.0.1")
+        form.Button1.PerformClick()
+        Assert.True(WaitFor(Function() Count(form.TextBox31) >= 2 AndAlso Count(form.TextBox2) >= 2))
+        form.Button1.PerformClick()
+        Assert.Equal({"0", "0", "Red"}, {form.TextBox1.Text, form.TextBox61.Text, form.TextBox1.BackColor.Name})
+        Assert.Equal("100", form.TextBox62.Text)
+        form.Close()
+    End Sub
+
     <Theory>
     <InlineData(True, "", "", "1", "0", "100", "LightGreen")>
     <InlineData(False, "3", "0", "3", "1", "75", "YellowGreen")>
